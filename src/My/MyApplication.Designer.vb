@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.ALVONIX.frmMain
+            Me.MainForm = Global.ALVONIX.frmALVONIXOperation
         End Sub
     End Class
 End Namespace
