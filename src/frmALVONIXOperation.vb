@@ -21,6 +21,7 @@ Public Class frmALVONIXOperation
         Dim myRandom As New Random()
 
         ' The main memory of the ALVONIX circuit is (2 ^ 16) bytes and every byte has 8 bits. 
+        alvonixCircuit.lstMemory.BeginUpdate()
         For i As Integer = 0 To (2 ^ 16) - 1 Step +1
             Dim binaryValue As String = ""
 
@@ -34,8 +35,9 @@ Public Class frmALVONIXOperation
             Next
 
             ' At every iteration, insert the related 8-bit binary string in the listbox
-            alvonixCircuit.lstMemory.Items.Insert(i, binaryValue)
+            alvonixCircuit.lstMemory.Items.Add(binaryValue)
         Next
+        alvonixCircuit.lstMemory.EndUpdate()
     End Sub
 
     ' First item of Simulator menu
