@@ -18,8 +18,8 @@ Module Ui
     Sub WhenModal(action As Action(Of Form))
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               Dim f As Form = Form.ActiveForm
-                               If f IsNot Nothing AndAlso f.Modal Then
+                               Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal)
+                               If f IsNot Nothing Then
                                    t.Stop()
                                    t.Dispose()
                                    action(f)
