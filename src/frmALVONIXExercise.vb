@@ -264,8 +264,11 @@ Public Class frmALVONIXExercise
             ElseIf pctTruck2.Visible = True Then
                 pctTruck2.Visible = False
                 ' From step 34 the truck stays disabled until case 6 enables it again. Case 33's
-                ' expiry also disables it.
-                If simulatorStep < 34 Then btnTruck.Enabled = True
+                ' expiry also disables it. Once the truck has crossed, A key is usable again too.
+                If simulatorStep < 34 Then
+                    btnTruck.Enabled = True
+                    btnAKey.Enabled = True
+                End If
             End If
 
             Select Case simulatorStep

@@ -149,7 +149,7 @@ Public Class ExerciseTests
         End Using
     End Sub
 
-    Private Shared Function StartToStep6(signals As Boolean) As frmALVONIXExercise
+    Friend Shared Function StartToStep6(signals As Boolean) As frmALVONIXExercise
         Dim ex As New frmALVONIXExercise()
         ex.Show()
         ex.cbxSignals.Checked = signals
@@ -166,12 +166,13 @@ Public Class ExerciseTests
     End Function
 
     ''' <summary>The lit device and the red lines of the handshake, from what pnlDevices paints.</summary>
-    Private Shared Function Lit(ex As frmALVONIXExercise) As String
+    Friend Shared Function Lit(ex As frmALVONIXExercise) As String
         Dim bmp As New Bitmap(ex.pnlDevices.Width, ex.pnlDevices.Height)
         ex.pnlDevices.DrawToBitmap(bmp, New Rectangle(Point.Empty, bmp.Size))
         Dim parts As New List(Of String)
         If ex.pnlKsen.BackColor <> Color.DarkKhaki Then parts.Add("Ksen")
-        For Each p In {Tuple.Create("IRQ3", 200, 101), Tuple.Create("INT", 70, 101), Tuple.Create("INTA", 70, 123)}
+        If ex.pnlKkeybrd.BackColor <> Color.DarkKhaki Then parts.Add("Kkeybrd")
+        For Each p In {Tuple.Create("IRQ1", 200, 79), Tuple.Create("IRQ3", 200, 101), Tuple.Create("IRQ6", 200, 123), Tuple.Create("INT", 70, 101), Tuple.Create("INTA", 70, 123)}
             If bmp.GetPixel(p.Item2, p.Item3).ToArgb() = Color.Red.ToArgb() Then parts.Add(p.Item1)
         Next
         bmp.Dispose()
