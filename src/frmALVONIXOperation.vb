@@ -421,6 +421,8 @@ Public Class frmALVONIXOperation
 
                     ' ErrorProvider 
                     alvonixCircuit.eprSimulator.SetError(alvonixCircuit.txtStatus, My.Resources.Strings.txtStatusError)
+                    ' The padding puts the icon over the box; Mono stacks the icon beneath it.
+                    alvonixCircuit.txtStatus.SendToBack()
                 Else
                     ' Node
                     alvonixCircuit.txtStatus.Text = "00000000"

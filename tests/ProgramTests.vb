@@ -2,10 +2,8 @@ Imports System.Runtime.ExceptionServices
 
 Public Class ProgramTests
     ''' <summary>
-    ''' Opens Program ALVONIX from the menu and answers it inside its modal loop, as Ui.WhenModal
-    ''' would; but that looks for Form.ActiveForm, which Mono takes from the window manager, and
-    ''' xvfb-run has none, so the dialog is found among the open forms. A failure inside the loop is
-    ''' caught, the dialog closed, and the failure thrown again here.
+    ''' Opens Program ALVONIX from the menu and answers it inside its modal loop. A failure inside
+    ''' the loop is caught, the dialog closed, and the failure thrown again here.
     ''' </summary>
     Private Shared Sub Program(op As frmALVONIXOperation, answer As Action(Of frmProgramALVONIX))
         Dim failure As ExceptionDispatchInfo = Nothing
