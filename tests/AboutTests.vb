@@ -30,6 +30,19 @@ Public Class AboutTests
     End Sub
 
     <Fact>
+    Sub HelpMenusHandTheHelpFileOnWithoutError()
+        Using ex As New frmALVONIXExercise()
+            ex.Show()
+            ex.tsmiHelpTopics.PerformClick()
+            ex.tsmiStatement.PerformClick()
+        End Using
+        Using op As New frmALVONIXOperation()
+            op.Show()
+            op.tsmiHelpTopics.PerformClick()
+        End Using
+    End Sub
+
+    <Fact>
     Sub AboutWithZeroSecondsStaysOpen()
         Using about As New frmAbout()
             about.Show()

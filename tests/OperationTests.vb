@@ -12,7 +12,8 @@ Public Class OperationTests
             Dim memory As ListBox = op.alvonixCircuit.lstMemory
             Assert.Equal(65536, memory.Items.Count)
             Assert.All(memory.Items.Cast(Of String)(), Sub(b) Assert.Matches("^[01]{8}$", b))
-            Assert.True(op.alvonixCircuit.pnlKdisk.Visible)
+            Dim c As usrCircuit = op.alvonixCircuit
+            Assert.All({c.pnlCPU, c.pnlALVONIX, c.pnlKint, c.pnlKdisk, c.lblMemory, c.lblMinAddr, c.lblMaxAddr}, Sub(p) Assert.True(p.Visible))
             Assert.Equal(New String() {"Go", "Simulator", "Help"}, op.tlsDMA.Items.Cast(Of ToolStripItem).Select(Function(i) i.Text).ToArray())
         Finally
             op.Close()
