@@ -6,7 +6,8 @@ Public Class AboutTests
         Try
             Dim result As DialogResult = DialogResult.None
             Dim shownAt, closedAt As Date
-            Ui.WhenModal(Sub(about)
+            Ui.WhenModal(AddressOf op.tsmiAbout.PerformClick,
+                         Sub(about)
                              Assert.IsType(Of frmAbout)(about)
                              shownAt = Date.Now
                              AddHandler about.FormClosed, Sub()
@@ -21,7 +22,6 @@ Public Class AboutTests
                                                     End Sub
                              guard.Start()
                          End Sub)
-            op.tsmiAbout.PerformClick()
             Assert.Equal(DialogResult.OK, result)
             Assert.InRange((closedAt - shownAt).TotalSeconds, 1.5, 25)
         Finally

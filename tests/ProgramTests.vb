@@ -1,28 +1,7 @@
-Imports System.Runtime.ExceptionServices
-
 Public Class ProgramTests
-    ''' <summary>
-    ''' Opens Program ALVONIX from the menu and answers it inside its modal loop. A failure inside
-    ''' the loop is caught, the dialog closed, and the failure thrown again here.
-    ''' </summary>
+    ''' <summary>Opens Program ALVONIX from the menu and answers it inside its modal loop.</summary>
     Private Shared Sub Program(op As frmALVONIXOperation, answer As Action(Of frmProgramALVONIX))
-        Dim failure As ExceptionDispatchInfo = Nothing
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim dlg As frmProgramALVONIX = Application.OpenForms.OfType(Of frmProgramALVONIX)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
-                               If dlg Is Nothing Then Return
-                               t.Stop()
-                               t.Dispose()
-                               Try
-                                   answer(dlg)
-                               Catch ex As Exception
-                                   failure = ExceptionDispatchInfo.Capture(ex)
-                               End Try
-                               If dlg.DialogResult = DialogResult.None Then dlg.Close()
-                           End Sub
-        t.Start()
-        op.tsmiProgramALVONIX.PerformClick()
-        If failure IsNot Nothing Then failure.Throw()
+        Ui.WhenModal(AddressOf op.tsmiProgramALVONIX.PerformClick, Sub(dlg) answer(CType(dlg, frmProgramALVONIX)))
     End Sub
 
     ''' <summary>Types into a field and lets the form validate it, as leaving the field does.</summary>

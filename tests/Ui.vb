@@ -13,18 +13,26 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Runs the action on the next tick of the message loop, so that it can answer a modal dialog.
+    ''' Opens a modal dialog and answers it on a tick of the dialog's own message loop. A failure
+    ''' inside the loop is caught, the dialog closed, and the failure thrown again here.
     ''' </summary>
-    Sub WhenModal(action As Action(Of Form))
+    Sub WhenModal(open As Action, answer As Action(Of Form))
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim f As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(o) o.Modal)
-                               If f IsNot Nothing Then
-                                   t.Stop()
-                                   t.Dispose()
-                                   action(f)
-                               End If
+                               If f Is Nothing Then Return
+                               t.Stop()
+                               t.Dispose()
+                               Try
+                                   answer(f)
+                               Catch ex As Exception
+                                   failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                                   f.Close()
+                               End Try
                            End Sub
         t.Start()
+        open()
+        If failure IsNot Nothing Then failure.Throw()
     End Sub
 End Module
