@@ -100,6 +100,10 @@ Public Class frmALVONIXExercise
         myGraphics.DrawString("IRQ1", drawFont, Brushes.Black, 173, 64)
         myGraphics.DrawString("IRQ3", drawFont, Brushes.Black, 173, 86)
         myGraphics.DrawString("IRQ6", drawFont, Brushes.Black, 173, 108)
+        myPen.Dispose()
+        myPenIzq.Dispose()
+        myPenBus.Dispose()
+        drawFont.Dispose()
 
     End Sub
 
@@ -278,6 +282,7 @@ Public Class frmALVONIXExercise
                 Case 0
                     ' The main listing is created only here and is reused at every return to step
                     ' 6.
+                    If Not exerciseMain Is Nothing Then exerciseMain.Dispose()
                     exerciseMain = New usrExerciseMain
                     pnlExerciseProg.Controls.Add(exerciseMain)
                     exerciseMain.lblExerciseMain1.Enabled = True
@@ -339,6 +344,7 @@ Public Class frmALVONIXExercise
 
                     ' Rutina Ksen. Posiciones 122:133 ALVONIX
                 Case 7
+                    If Not routineKsen Is Nothing Then routineKsen.Dispose()
                     routineKsen = New usrRoutineKsen
                     ' Borramos el contenido del panel que muestra el ejercicio
                     pnlExerciseProg.Controls.Clear()
@@ -408,6 +414,7 @@ Public Class frmALVONIXExercise
                         ' The guard keeps timer ticks from creating and restarting a new countdown
                         ' on every call while one is already showing. The countdown's TimeExpired
                         ' event, not this case, moves the step on.
+                        If Not countdown Is Nothing Then countdown.Dispose()
                         countdown = New usrCountdown
                         countdown.seconds = 20
                         pnlExerciseProg.Controls.Clear()
@@ -416,6 +423,7 @@ Public Class frmALVONIXExercise
                     End If
                     btnNext.Enabled = False
                 Case 18
+                    If Not routineKclk Is Nothing Then routineKclk.Dispose()
                     routineKclk = New usrRoutineKclk
                     routineKclk.lblRoutineKclk6.Enabled = True
                     routineKclk.lblRoutineKclk7.Enabled = True
@@ -475,6 +483,7 @@ Public Class frmALVONIXExercise
                 Case 26
                     ' Se da tiempo para pasar
                     If Not pnlExerciseProg.Controls.Contains(countdown) Then
+                        If Not countdown Is Nothing Then countdown.Dispose()
                         countdown = New usrCountdown
                         countdown.seconds = 180
                         pnlExerciseProg.Controls.Clear()
@@ -492,6 +501,7 @@ Public Class frmALVONIXExercise
                 Case 27
                     ' Each pass creates a new Kclk listing, so lines enabled in the previous pass
                     ' do not carry over.
+                    If Not routineKclk Is Nothing Then routineKclk.Dispose()
                     routineKclk = New usrRoutineKclk
                     routineKclk.lblRoutineKclk17.Enabled = True
                     routineKclk.lblRoutineKclk18.Enabled = True
@@ -534,6 +544,7 @@ Public Class frmALVONIXExercise
                     ' Rutina principal. Paso 14 ALVONIX. Variable para la sincronización 240:47.
                 Case 33
                     If Not pnlExerciseProg.Controls.Contains(countdown) Then
+                        If Not countdown Is Nothing Then countdown.Dispose()
                         countdown = New usrCountdown
                         countdown.seconds = 20
                         pnlExerciseProg.Controls.Clear()
@@ -545,6 +556,7 @@ Public Class frmALVONIXExercise
                     ' Rutina Kclk. Paso 7 ALVONIX
                     ' La variable para la sincronización contiene 48 pasos. Posiciones 0:11, 20:31 y 36:47.
                 Case 34
+                    If Not routineKclk Is Nothing Then routineKclk.Dispose()
                     routineKclk = New usrRoutineKclk
                     routineKclk.lblRoutineKclk26.Enabled = True
                     routineKclk.lblRoutineKclk27.Enabled = True
@@ -633,6 +645,7 @@ Public Class frmALVONIXExercise
 
                     ' Rutina Kkeybrd
                 Case 45
+                    If Not routineKkeybrd Is Nothing Then routineKkeybrd.Dispose()
                     routineKkeybrd = New usrRoutineKkeybrd
                     pnlExerciseProg.Controls.Clear()
                     pnlExerciseProg.Controls.Add(routineKkeybrd)
@@ -764,6 +777,7 @@ Public Class frmALVONIXExercise
 
                     ' Rutina ALVONIX
                 Case 60
+                    If Not routineALVONIX Is Nothing Then routineALVONIX.Dispose()
                     routineALVONIX = New usrRoutineALVONIX
                     pnlExerciseProg.Controls.Clear()
                     pnlExerciseProg.Controls.Add(routineALVONIX)

@@ -72,6 +72,9 @@ Public Class usrCircuit
         g.DrawString("DMAR", myFont, System.Drawing.Brushes.Black, 255, 266)
         g.DrawString("DMAG", myFont, System.Drawing.Brushes.Black, 270, 296)
         g.DrawString(My.Resources.Strings.drwStrBuses, myFont, System.Drawing.Brushes.Black, 228, 188)
+        myPen.Dispose()
+        cPen.Dispose()
+        myFont.Dispose()
 
 
     End Sub
