@@ -44,11 +44,12 @@ Public Class frmALVONIXExercise
         ' Dibujo de las conexiones de tipo Bus
         Dim myGraphics As Graphics = e.Graphics
         Dim myPen As Pen = New Pen(Color.Black, 3)
+        Dim arrowCap As New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
         Dim myPenIzq As Pen = New Pen(Color.Black, 3)
-        myPenIzq.CustomEndCap = New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
+        myPenIzq.CustomEndCap = arrowCap
         Dim myPenBus As Pen = New Pen(Color.Black, 3)
-        myPenBus.CustomStartCap = New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
-        myPenBus.CustomEndCap = New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
+        myPenBus.CustomStartCap = arrowCap
+        myPenBus.CustomEndCap = arrowCap
         ' The plain and left-arrow pens are rebuilt on every paint and never recoloured. Only the
         ' arrayPen lines change colour during the simulation.
         myGraphics.DrawLine(myPen, 0, 5, 565, 5)
@@ -104,6 +105,7 @@ Public Class frmALVONIXExercise
         myPenIzq.Dispose()
         myPenBus.Dispose()
         drawFont.Dispose()
+        arrowCap.Dispose()
 
     End Sub
 

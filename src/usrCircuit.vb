@@ -21,7 +21,8 @@ Public Class usrCircuit
 
         Dim myPen As New Pen(Color.Black, 3)
         Dim cPen As New Pen(Color.Black, 3)
-        cPen.CustomEndCap = New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
+        Dim arrowCap As New System.Drawing.Drawing2D.AdjustableArrowCap(3.75, 3.75)
+        cPen.CustomEndCap = arrowCap
 
         'DATA-----------------------------------
         '1---------------
@@ -75,6 +76,7 @@ Public Class usrCircuit
         myPen.Dispose()
         cPen.Dispose()
         myFont.Dispose()
+        arrowCap.Dispose()
 
 
     End Sub
