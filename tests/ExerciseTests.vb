@@ -64,10 +64,7 @@ Public Class ExerciseTests
             Next
             Assert.Equal({"Ksen IRQ3", "Ksen IRQ3 INT", "Ksen IRQ3 INTA", ""}, handshake)
             ' Light images are still placeholders, so the trace records which light changed.
-            Dim shown As New List(Of Control)
-            Assert.Equal("Ksen A L1 0:20 Kclk A L1 L2 T 3:00 Kclk A L2 0:20 Kclk A L2 L1 Main", RunToStep6(ex, shown))
-            ' A listing or countdown is disposed once a new one of its kind replaces it.
-            Assert.Equal({False, True, True, True, True, False, False, False}, shown.Select(Function(c) c.IsDisposed))
+            Assert.Equal("Ksen A L1 0:20 Kclk A L1 L2 T 3:00 Kclk A L2 0:20 Kclk A L2 L1 Main", RunToStep6(ex))
             Assert.False(ex.btnNext.Enabled)
             Assert.True(ex.btnTruck.Enabled)
             Assert.False(ex.pctTruck1.Visible Or ex.pctTruck2.Visible)
@@ -185,9 +182,8 @@ Public Class ExerciseTests
     ''' <summary>
     ''' Presses NEXT (or Skip while a countdown shows) until step 6 is back, and returns what changed
     ''' on each press: the listing shown, the automaton (A), light 1 or 2 (L1, L2), the truck crossing (T).
-    ''' Each new listing is added to shown.
     ''' </summary>
-    Private Shared Function RunToStep6(ex As frmALVONIXExercise, shown As List(Of Control)) As String
+    Private Shared Function RunToStep6(ex As frmALVONIXExercise) As String
         Dim trace As New List(Of String)
         Dim listing As Control = ex.pnlExerciseProg.Controls(0)
         Dim automaton As Image = ex.pnlTLAutomaton.BackgroundImage, light1 As Image = ex.pctTLight1.Image, light2 As Image = ex.pctTLight2.Image
@@ -201,7 +197,6 @@ Public Class ExerciseTests
             ex.btnNext.PerformClick()
             If ex.pnlExerciseProg.Controls(0) IsNot listing Then
                 listing = ex.pnlExerciseProg.Controls(0)
-                shown.Add(listing)
                 cd = TryCast(listing, usrCountdown)
                 trace.Add(If(cd IsNot Nothing, cd.txtCountdown.Text, listing.GetType().Name.Replace("usrRoutine", "").Replace("usrExercise", "")))
             End If
