@@ -29,7 +29,7 @@ Partial Class usrCircuit
         Me.pnlCPU = New System.Windows.Forms.Panel
         Me.lblCPU = New System.Windows.Forms.Label
         Me.pnlKdisk = New System.Windows.Forms.Panel
-        Me.lblKdisc = New System.Windows.Forms.Label
+        Me.lblKdisk = New System.Windows.Forms.Label
         Me.pnlALVONIX = New System.Windows.Forms.Panel
         Me.lblALVONIX = New System.Windows.Forms.Label
         Me.txtAddress = New System.Windows.Forms.TextBox
@@ -112,23 +112,23 @@ Partial Class usrCircuit
         Me.pnlKdisk.AccessibleName = Nothing
         resources.ApplyResources(Me.pnlKdisk, "pnlKdisk")
         Me.pnlKdisk.BackgroundImage = Nothing
-        Me.pnlKdisk.Controls.Add(Me.lblKdisc)
+        Me.pnlKdisk.Controls.Add(Me.lblKdisk)
         Me.eprSimulator.SetError(Me.pnlKdisk, resources.GetString("pnlKdisk.Error"))
         Me.pnlKdisk.Font = Nothing
         Me.eprSimulator.SetIconAlignment(Me.pnlKdisk, CType(resources.GetObject("pnlKdisk.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
         Me.eprSimulator.SetIconPadding(Me.pnlKdisk, CType(resources.GetObject("pnlKdisk.IconPadding"), Integer))
         Me.tltALVONIX.SetToolTip(Me.pnlKdisk, resources.GetString("pnlKdisk.ToolTip"))
         '
-        'lblKdisc
+        'lblKdisk
         '
-        Me.lblKdisc.AccessibleDescription = Nothing
-        Me.lblKdisc.AccessibleName = Nothing
-        resources.ApplyResources(Me.lblKdisc, "lblKdisc")
-        Me.eprSimulator.SetError(Me.lblKdisc, resources.GetString("lblKdisc.Error"))
-        Me.lblKdisc.Font = Nothing
-        Me.eprSimulator.SetIconAlignment(Me.lblKdisc, CType(resources.GetObject("lblKdisc.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
-        Me.eprSimulator.SetIconPadding(Me.lblKdisc, CType(resources.GetObject("lblKdisc.IconPadding"), Integer))
-        Me.tltALVONIX.SetToolTip(Me.lblKdisc, resources.GetString("lblKdisc.ToolTip"))
+        Me.lblKdisk.AccessibleDescription = Nothing
+        Me.lblKdisk.AccessibleName = Nothing
+        resources.ApplyResources(Me.lblKdisk, "lblKdisk")
+        Me.eprSimulator.SetError(Me.lblKdisk, resources.GetString("lblKdisk.Error"))
+        Me.lblKdisk.Font = Nothing
+        Me.eprSimulator.SetIconAlignment(Me.lblKdisk, CType(resources.GetObject("lblKdisk.IconAlignment"), System.Windows.Forms.ErrorIconAlignment))
+        Me.eprSimulator.SetIconPadding(Me.lblKdisk, CType(resources.GetObject("lblKdisk.IconPadding"), Integer))
+        Me.tltALVONIX.SetToolTip(Me.lblKdisk, resources.GetString("lblKdisk.ToolTip"))
         '
         'pnlALVONIX
         '
@@ -341,7 +341,7 @@ Partial Class usrCircuit
     Friend WithEvents pnlCPU As System.Windows.Forms.Panel
     Friend WithEvents lblCPU As System.Windows.Forms.Label
     Friend WithEvents pnlKdisk As System.Windows.Forms.Panel
-    Friend WithEvents lblKdisc As System.Windows.Forms.Label
+    Friend WithEvents lblKdisk As System.Windows.Forms.Label
     Friend WithEvents pnlALVONIX As System.Windows.Forms.Panel
     Friend WithEvents lblALVONIX As System.Windows.Forms.Label
     Friend WithEvents txtAddress As System.Windows.Forms.TextBox
