@@ -8,9 +8,9 @@ Public Class usrCountdown
     Public WriteOnly Property seconds As Integer
         Set(ByVal value As Integer)
             secondsQuantity = value
-            Dim txtMinute As Integer = secondsQuantity \ 60
-            Dim txtSecond As Integer = secondsQuantity Mod 60
-            Me.txtCountdown.Text = String.Format("{0}:{1:00}", txtMinute, txtSecond)
+            Dim minutes As Integer = secondsQuantity \ 60
+            Dim remainingSeconds As Integer = secondsQuantity Mod 60
+            Me.txtCountdown.Text = String.Format("{0}:{1:00}", minutes, remainingSeconds)
         End Set
     End Property
 
@@ -24,9 +24,9 @@ Public Class usrCountdown
             Me.btnSkip.Enabled = False
             RaiseEvent TimeExpired()
         End If
-        Dim txtMinute As Integer = secondsQuantity \ 60
-        Dim txtSecond As Integer = secondsQuantity Mod 60
-        Me.txtCountdown.Text = String.Format("{0}:{1:00}", txtMinute, txtSecond)
+        Dim minutes As Integer = secondsQuantity \ 60
+        Dim remainingSeconds As Integer = secondsQuantity Mod 60
+        Me.txtCountdown.Text = String.Format("{0}:{1:00}", minutes, remainingSeconds)
     End Sub
 
     ''' <summary>
