@@ -24,7 +24,7 @@ Public Class frmProgramALVONIX
 
     End Sub
 
-    Private Sub frmDataRequest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmProgramALVONIX_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ControlBits()
     End Sub
 
